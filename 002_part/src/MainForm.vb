@@ -9,6 +9,33 @@ Partial Public Class MainForm
     Private _basePath As String
 
     ''' <summary>
+    ''' Caption of the Save Links question, set at load from ComposeCaption.
+    ''' </summary>
+    Private ttl As String
+
+    ''' <summary>
+    ''' Reads the install folder that the setup program wrote, sets the caption and fills ItemList
+    ''' with the group names in nam_dict.txt, one name a line.
+    ''' </summary>
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ttl = ComposeCaption()
+            _basePath = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CB", "InstallDir", Nothing)
+            ItemList.Items.AddRange(IO.File.ReadAllLines(_basePath & "nam_dict.txt"))
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Leaves the program's title in captionStart and a space and its version in captionEnd.
+    ''' </summary>
+    Private Sub FillCaptionParts(ByRef captionStart As String, ByRef captionEnd As String)
+        captionStart = My.Application.Info.Title
+        captionEnd = " " & My.Application.Info.Version.ToString()
+    End Sub
+
+    ''' <summary>
     ''' Builds a caption by joining, start first, the two strings FillCaptionParts leaves in its two
     ''' arguments; any exception gives an empty string.
     ''' </summary>
@@ -270,11 +297,7 @@ Partial Public Class MainForm
         Cursor.Current = Cursors.Default
         RichTextBox02.Visible = False
     End Sub
-    ''' <summary>
-    ''' Has no Handles clause, so nothing shown here shows this text, while LeaveTip16 still hides
-    ''' the box when leaving MinimizeHintControl.
-    ''' </summary>
-    Private Sub EnterTip15(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EnterTip15(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeHintControl.MouseHover
         Cursor.Current = Cursors.Hand
         ShowTooltip("To minimize this program, press ctrl + m When your cursor is active.")
 
