@@ -896,6 +896,7 @@ Partial Class MainForm
         'RichTextBox02
         '
         Me.RichTextBox02.Location = New System.Drawing.Point(633, 568)
+        Me.RichTextBox02.Size = New System.Drawing.Size(100, 23)
         Me.RichTextBox02.Visible = False
         '
         'SaveButton
