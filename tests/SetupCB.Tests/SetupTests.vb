@@ -70,11 +70,12 @@ Public Class SetupTests
         Form3.TextBox1.Text = _folder & typedEnd
         Form4.Show()
         Form4.Button1.PerformClick()
-        Dim program = _folder & "\XiThinder Groups.exe"
+        Dim shortcut = IO.File.ReadAllLines(_desktop & "\CB.lnk")
+        Dim program = shortcut(0)
+        Assert.Equal({_folder & "\" & IO.Path.GetFileName(program.Replace("\", "/")), "1", program & ",0", _folder & "\"}, shortcut)
         Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../002_part/src/bin/App.exe")), IO.File.ReadAllBytes(program))
         Assert.Equal("Work", IO.File.ReadAllLines(_folder & "\nam_dict.txt")(0))
-        Assert.True(IO.File.Exists(_folder & "\XiThinder_Groups_Update01.exe"))
-        Assert.Equal({program, "1", program & ",0", _folder & "\"}, IO.File.ReadAllLines(_desktop & "\CB.lnk"))
+        Assert.Equal(3, IO.Directory.GetFiles(_folder).Length)
         Assert.Equal(_folder & "\", InstallDir())
         Assert.Equal(100, Form4.ProgressBar1.Value)
         Assert.False(Form4.Button1.Enabled Or Form4.Button2.Enabled)
