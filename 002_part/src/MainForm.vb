@@ -14,10 +14,13 @@ Partial Public Class MainForm
     Private ttl As String
 
     ''' <summary>
-    ''' Reads the install folder that the setup program wrote, sets the caption and fills ItemList
+    ''' Gives DeleteButton and ExportButton the hand on MouseMove through ShowHandCursor, reads the
+    ''' install folder that the setup program wrote, sets the caption and fills ItemList
     ''' with the group names in nam_dict.txt, one name a line.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler DeleteButton.MouseMove, AddressOf ShowHandCursor
+        AddHandler ExportButton.MouseMove, AddressOf ShowHandCursor
         Try
             ttl = ComposeCaption()
             _basePath = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CB", "InstallDir", Nothing)

@@ -78,6 +78,10 @@ Public Class MainFormTests
         Assert.Equal(Cursors.Hand, Cursor.Current)
         Raise(_form.HoverControl03, "OnMouseLeave")
         Assert.Equal(Cursors.Default, Cursor.Current)
+        Raise(_form.DeleteButton, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+        Assert.Equal(Cursors.Hand, Cursor.Current)
+        Raise(_form.DeleteButton, "OnMouseLeave")
+        Assert.Equal(Cursors.Default, Cursor.Current)
     End Sub
 
     <Fact>
