@@ -74,14 +74,12 @@ Public Class MainFormTests
         Assert.Equal(Cursors.Default, Cursor.Current)
         Raise(_form.MinimizeHintControl, "OnMouseHover")
         Assert.Equal("To minimize this program, press ctrl + m When your cursor is active.", _form.RichTextBox02.Text)
-        Raise(_form.HoverControl03, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
-        Assert.Equal(Cursors.Hand, Cursor.Current)
-        Raise(_form.HoverControl03, "OnMouseLeave")
-        Assert.Equal(Cursors.Default, Cursor.Current)
-        Raise(_form.DeleteButton, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
-        Assert.Equal(Cursors.Hand, Cursor.Current)
-        Raise(_form.DeleteButton, "OnMouseLeave")
-        Assert.Equal(Cursors.Default, Cursor.Current)
+        For Each c As Control In {_form.HoverControl03, _form.DeleteButton}
+            Raise(c, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0))
+            Assert.Equal(Cursors.Hand, Cursor.Current)
+            Raise(c, "OnMouseLeave")
+            Assert.Equal(Cursors.Default, Cursor.Current)
+        Next
     End Sub
 
     <Fact>
