@@ -16,16 +16,16 @@ Public Class Form4
         Try
             ProgressBar1.Value = 10
             If IO.Directory.Exists(Form3.TextBox1.Text & "") = False Then
-                ' A failed create is ignored; the writes below then fail into their own Catch, but
-                ' shortcuts and the registry value are still made.
+                ' A failed create goes on to the outer Catch, which shows the error.
                 Try
                     IO.Directory.CreateDirectory(Form3.TextBox1.Text & "")
                 Catch ex As Exception
+                    Throw
                 End Try
 
             End If
-            ' An empty folder path makes Substring throw here; the outer Catch then ends the click
-            ' with the bar at 10 and nothing written.
+            ' An empty folder path has already failed at CreateDirectory, so Substring finds a last
+            ' character here.
             If Form3.TextBox1.Text.Substring(Form3.TextBox1.Text.Length - 1, 1) = "\" Then
             Else
                 ' The trailing backslash lets file names be appended directly, e.g. "C:\CB"
@@ -36,13 +36,14 @@ Public Class Form4
             ProgressBar1.Value = 20
 
 
-            ' One Try covers all three writes, so a failure skips every file after it.
+            ' One Try covers all three writes, so a failure skips every file after it and goes on to
+            ' the outer Catch before any shortcut or registry value is made.
             Try
                 System.IO.File.WriteAllBytes(Form3.TextBox1.Text & "XiThinder Groups.exe", My.Resources.XiThinder_Groups)
                 System.IO.File.WriteAllBytes(Form3.TextBox1.Text & "XiThinder_Groups_Update01.exe", My.Resources.XiThinder_Groups_Update01)
                 System.IO.File.WriteAllBytes(Form3.TextBox1.Text & "nam_dict.txt", My.Resources.nam_dict)
             Catch ex As Exception
-
+                Throw
             End Try
 
 
@@ -61,7 +62,7 @@ Public Class Form4
             Button3.Visible = True
             ProgressBar1.Value = 100
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -100,7 +101,7 @@ Public Class Form4
             shortcut.WorkingDirectory = WorkDirectory
             shortcut.Save()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Function
@@ -121,7 +122,7 @@ Public Class Form4
             shortcut.WorkingDirectory = WorkDirectory
             shortcut.Save()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 

@@ -13,6 +13,7 @@ Public Class SetupTests
         My.Forms.Form3 = Nothing
         My.Computer.Registry.CurrentUser.DeleteSubKeyTree("Software\CB", False)
         If IO.Directory.Exists(_folder) Then IO.Directory.Delete(_folder, True)
+        If IO.File.Exists(_folder) Then IO.File.Delete(_folder)
     End Sub
 
     Private Shared Function InstallDir() As Object
@@ -82,11 +83,35 @@ Public Class SetupTests
         Assert.True(Form4.Button3.Visible)
     End Sub
 
-    <Fact>
-    Public Sub InstallWithAnEmptyFolderWritesNothing()
+    ''' <summary>
+    ''' An install that cannot write: no folder typed, a folder under a file, which cannot be made, or
+    ''' a program file in use. The error is shown; no shortcut and no InstallDir are made.
+    ''' </summary>
+    <Theory>
+    <InlineData("", 10)>
+    <InlineData("\CB", 10)>
+    <InlineData("in use", 20)>
+    Public Sub InstallThatCannotWriteShowsTheErrorAndMakesNoShortcut(ByVal typed As String, ByVal bar As Integer)
+        IO.Directory.CreateDirectory(_desktop)
+        IO.File.Delete(_desktop & "\CB.lnk")
+        Dim held As IO.FileStream = Nothing
+        If typed = "\CB" Then
+            IO.File.WriteAllText(_folder, "")
+            typed = _folder & typed
+        ElseIf typed = "in use" Then
+            IO.Directory.CreateDirectory(_folder)
+            held = IO.File.Create(_folder & "\nam_dict.txt")
+            typed = _folder
+        End If
+        Form3.TextBox1.Text = typed
         Form4.Show()
-        Form4.Button1.PerformClick()
-        Assert.Equal(10, Form4.ProgressBar1.Value)
+        Using boxes As New MessageBoxAnswerer("OK")
+            Form4.Button1.PerformClick()
+            held?.Dispose()
+            Assert.Single(boxes.Messages)
+        End Using
+        Assert.Equal(bar, Form4.ProgressBar1.Value)
+        Assert.False(IO.File.Exists(_desktop & "\CB.lnk"))
         Assert.Null(InstallDir())
         Assert.True(Form4.Button1.Enabled)
     End Sub
