@@ -66,39 +66,36 @@ Partial Public Class MainForm
             ' Started before the question so the animation shows at once; modal message boxes keep
             ' pumping messages, so Tick keeps firing while either dialog is open.
             Timer01.Start()
-            Dim vbtext As String = "Are you sure you want to save all Your Links?"
-            Dim answer As DialogResult = MessageBox.Show(vbtext, ttl, MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
+            Dim answer As DialogResult = MessageBox.Show("Are you sure you want to save all Your Links?", ttl, MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
             If answer = DialogResult.Yes Then
-                Dim linkd As String
-                ' FreeFile returns an Integer; it is kept as text and turned back with CInt at
-                ' each use.
-                Dim fileNumber As String = FreeFile()
-                linkd = _basePath + "links.txt"
+                Dim linksFile As String
+                Dim fileNumber As Integer = FreeFile()
+                linksFile = _basePath + "links.txt"
                 ' Example: with _basePath "D:\Links\" the source is "D:\Links\links.txt"; with
                 ' "Work" selected the target is "D:\Links\Work.txt".
-                FileOpen(CInt(fileNumber), linkd, OpenMode.Input)
+                FileOpen(fileNumber, linksFile, OpenMode.Input)
 
                 ' A Do...Loop While body runs before EOF is first tested, so LineInput is called
                 ' once even on an empty file.
                 Do
                     Dim linkLine As String
-                    linkLine = LineInput(CInt(fileNumber))
-                    Dim groupFile As Object
+                    linkLine = LineInput(fileNumber)
+                    Dim groupFile As String
                     ' The selected item is read again on every pass, so the target follows the
                     ' current selection.
-                    groupFile = _basePath & "" & ItemList.SelectedItem
-                    Dim fileN As String = FreeFile()
+                    groupFile = _basePath & ItemList.SelectedItem
+                    Dim groupFileNumber As Integer = FreeFile()
                     ' Append mode creates the group file if needed and adds to its end; it is
                     ' opened and closed per line, and because the source file is still open,
                     ' FreeFile hands out a different number here.
-                    FileOpen(CInt(fileN), groupFile & ".txt", OpenMode.Append)
-                    PrintLine(CInt(fileN), linkLine)
-                    FileClose(CInt(fileN))
-                Loop While EOF(CInt(fileNumber)) = False
+                    FileOpen(groupFileNumber, groupFile & ".txt", OpenMode.Append)
+                    PrintLine(groupFileNumber, linkLine)
+                    FileClose(groupFileNumber)
+                Loop While EOF(fileNumber) = False
 
 
                 ' Closed only after the loop has read through to EOF.
-                FileClose(CInt(fileNumber))
+                FileClose(fileNumber)
 
                 MessageBox.Show("All links have been saved!")
             End If
