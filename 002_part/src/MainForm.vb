@@ -49,7 +49,7 @@ Partial Public Class MainForm
             ' Both parts start empty, so whatever FillCaptionParts does not set adds nothing to
             ' the result.
             FillCaptionParts(captionStart, captionEnd)
-            ComposeCaption = "" & captionStart & "" & captionEnd
+            ComposeCaption = captionStart & captionEnd
         Catch ex As Exception
             ' Errors are swallowed here, so callers only ever see a string, possibly empty.
             ComposeCaption = ""
@@ -120,16 +120,14 @@ Partial Public Class MainForm
         Try
             Dim pos As Point
 
-            Dim X As String
-            Dim Y As String
+            Dim X As Integer
+            Dim Y As Integer
 
 
             ' Cursor.Position is in screen coordinates; subtracting the form's Location turns it
             ' into an offset from the form window's outer corner, which is then used as the box's
             ' position inside the form.
             pos = Cursor.Position
-            ' X and Y are Strings, so the Integer differences are converted to text here and back
-            ' to Integer when assigned to the Point.
             X = pos.X - Me.Location.X
             Y = pos.Y - Me.Location.Y
             RichTextBox02.Text = tipText
@@ -137,12 +135,7 @@ Partial Public Class MainForm
             ' 15 pixels. Example: a 100-character tip gives 15 + 100/28*15 = 68.57, which CInt
             ' rounds to 69.
             RichTextBox02.Size = New Size(160, CInt(15 + tipText.Length / 28 * 15))
-            Dim Fander As Point
-            Fander.X = X
-            Fander.Y = Y
-            ' Point is a structure, so it is filled in as a local and then assigned whole to
-            ' Location.
-            RichTextBox02.Location = Fander
+            RichTextBox02.Location = New Point(X, Y)
             RichTextBox02.Visible = True
 
             ' Brings the box above sibling controls so the tip is not hidden behind the control
@@ -321,7 +314,7 @@ Partial Public Class MainForm
             Timer01.Interval = 200
             ' Local flag, reset to 0 on each tick, letting at most one of the four step blocks
             ' below fire per tick.
-            Dim ao As Int32 = 0
+            Dim stepTaken As Int32 = 0
 
             ' With nothing visible, PictureBox01 is shown and the last block then moves straight
             ' on to PictureBox02 in the same tick, so a fresh start first displays PictureBox02.
@@ -331,38 +324,38 @@ Partial Public Class MainForm
 
             ' Blocks test 4, 3, 2, 1 in that order; if several boxes are visible, the
             ' highest-numbered one decides the step and the rest are hidden.
-            If PictureBox04.Visible = True And ao = 0 Then
+            If PictureBox04.Visible = True And stepTaken = 0 Then
                 PictureBox01.Visible = True
                 PictureBox02.Visible = False
                 PictureBox03.Visible = False
                 PictureBox04.Visible = False
-                ao = 1
+                stepTaken = 1
             End If
 
-            If PictureBox03.Visible = True And ao = 0 Then
+            If PictureBox03.Visible = True And stepTaken = 0 Then
                 PictureBox01.Visible = False
                 PictureBox02.Visible = False
                 PictureBox03.Visible = False
                 PictureBox04.Visible = True
-                ao = 1
+                stepTaken = 1
             End If
 
-            If PictureBox02.Visible = True And ao = 0 Then
+            If PictureBox02.Visible = True And stepTaken = 0 Then
                 PictureBox01.Visible = False
                 PictureBox02.Visible = False
                 PictureBox03.Visible = True
                 PictureBox04.Visible = False
-                ao = 1
+                stepTaken = 1
             End If
 
             ' Example trace: 1 visible gives 2; next tick 2 gives 3, then 3 gives 4, then 4 gives
             ' 1 again.
-            If PictureBox01.Visible = True And ao = 0 Then
+            If PictureBox01.Visible = True And stepTaken = 0 Then
                 PictureBox01.Visible = False
                 PictureBox02.Visible = True
                 PictureBox03.Visible = False
                 PictureBox04.Visible = False
-                ao = 1
+                stepTaken = 1
             End If
 
 
