@@ -15,10 +15,10 @@ Public Class Form4
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ProgressBar1.Value = 10
-            If IO.Directory.Exists(Form3.TextBox1.Text & "") = False Then
+            If IO.Directory.Exists(Form3.TextBox1.Text) = False Then
                 ' A failed create goes on to the outer Catch, which shows the error.
                 Try
-                    IO.Directory.CreateDirectory(Form3.TextBox1.Text & "")
+                    IO.Directory.CreateDirectory(Form3.TextBox1.Text)
                 Catch ex As Exception
                     Throw
                 End Try
@@ -50,10 +50,10 @@ Public Class Form4
             Dim desktop As String
             desktop = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
             ' Both shortcuts are named "CB.lnk" and start in the install folder.
-            MakeShortcut(Form3.TextBox1.Text & "XiThinder Groups.exe", desktop, "CB", Form3.TextBox1.Text & "")
+            MakeShortcut(Form3.TextBox1.Text & "XiThinder Groups.exe", desktop, "CB", Form3.TextBox1.Text)
             Dim startmenue As String
             startmenue = Environment.GetFolderPath(Environment.SpecialFolder.StartMenu)
-            MakeStartMenue(Form3.TextBox1.Text & "XiThinder Groups.exe", startmenue, "CB", Form3.TextBox1.Text & "")
+            MakeStartMenue(Form3.TextBox1.Text & "XiThinder Groups.exe", startmenue, "CB", Form3.TextBox1.Text)
             RegistrySchluesselErstellen()
 
             ' These are reached only when no step above let an exception escape.
@@ -75,9 +75,9 @@ Public Class Form4
             registry = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
             Dim value As String
             value = CStr(registry.GetValue("CB"))
-            If value <> Application.ExecutablePath.ToString Then
+            If value <> Application.ExecutablePath Then
                 registry.CreateSubKey("CB")
-                registry.SetValue("CB", Application.ExecutablePath.ToString)
+                registry.SetValue("CB", Application.ExecutablePath)
             End If
         Catch ex As Exception
 
@@ -130,7 +130,7 @@ Public Class Form4
 
     Function RegistrySchluesselErstellen()
         Try
-            Registry.SetValue("HKEY_CURRENT_USER\Software\CB", "InstallDir", Form3.TextBox1.Text & "")
+            Registry.SetValue("HKEY_CURRENT_USER\Software\CB", "InstallDir", Form3.TextBox1.Text)
 
         Catch ex As Exception
 
