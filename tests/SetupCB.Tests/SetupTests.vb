@@ -74,7 +74,7 @@ Public Class SetupTests
         Dim shortcut = IO.File.ReadAllLines(_desktop & "\CB.lnk")
         Dim program = shortcut(0)
         Assert.Equal({_folder & "\" & IO.Path.GetFileName(program.Replace("\", "/")), "1", program & ",0", _folder & "\"}, shortcut)
-        Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../002_part/src/bin/App.exe")), IO.File.ReadAllBytes(program))
+        Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../App/src/bin/App.exe")), IO.File.ReadAllBytes(program))
         Assert.Equal("Work", IO.File.ReadAllLines(_folder & "\nam_dict.txt")(0))
         Assert.Equal(3, IO.Directory.GetFiles(_folder).Length)
         Assert.Equal(_folder & "\", InstallDir())
