@@ -270,7 +270,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Hides the tip when leaving HoverControl02; no handler here shows a tip for that control.
     ''' </summary>
-    Private Sub LeaveTip13(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoverControl02.MouseLeave
+    Private Sub HoverControl02_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HoverControl02.MouseLeave
         Cursor.Current = Cursors.Default
         RichTextBox02.Visible = False
     End Sub
@@ -278,7 +278,7 @@ Partial Public Class MainForm
         Cursor.Current = Cursors.Hand
         ShowTooltip("Press this button to close this program!")
     End Sub
-    Private Sub LeaveTip14(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.MouseLeave
+    Private Sub LeaveTip13(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.MouseLeave
         Cursor.Current = Cursors.Default
         RichTextBox02.Visible = False
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class MainForm
         Cursor.Current = Cursors.Hand
         ShowTooltip("Press to quickly restore all of your links.")
     End Sub
-    Private Sub LeaveTip15(ByVal sender As Object, ByVal e As System.EventArgs) Handles RestoreLinksButton.MouseLeave
+    Private Sub LeaveTip14(ByVal sender As Object, ByVal e As System.EventArgs) Handles RestoreLinksButton.MouseLeave
         Cursor.Current = Cursors.Default
         RichTextBox02.Visible = False
     End Sub
@@ -298,7 +298,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Hides RichTextBox02 whichever control last showed it.
     ''' </summary>
-    Private Sub LeaveTip16(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeHintControl.MouseLeave
+    Private Sub LeaveTip15(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeHintControl.MouseLeave
         Cursor.Current = Cursors.Default
         RichTextBox02.Visible = False
     End Sub
